@@ -1,4 +1,4 @@
-Public Class Softwares_para_seguran_a_m_diaTests
+Public Class Softwares_para_segurança_médiaTests
 
     <Fact>
     Public Sub OpensTheArticleWindowWithItsIconAndAFullBrowser()
